@@ -1,9 +1,3 @@
-Imports System.Drawing
-Imports System.Reflection
-Imports System.Windows.Forms
-Imports Tela_Box
-Imports Xunit
-
 Public Class SplashScreenTests
 
     Private Shared Function Label(ByVal form As Form, ByVal name As String) As String

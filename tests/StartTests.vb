@@ -1,7 +1,3 @@
-Imports System.Diagnostics
-Imports System.IO
-Imports Xunit
-
 Public Class StartTests
 
     <Fact>
